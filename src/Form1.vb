@@ -1,0 +1,373 @@
+Imports Ingressus
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' components stays Nothing when the designer adds no components, so the check avoids a
+        ' NullReferenceException. When disposing is False the call comes from the finalizer, and
+        ' managed objects must not be touched then.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        ' This runs whether disposing is True or False, so the base form always releases its own
+        ' handle and child controls, even when components was Nothing.
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' Fields declared without WithEvents cannot appear in a Handles clause. Any event from them
+    ''' has to be attached with AddHandler instead.
+    ''' </summary>
+    Private groupBox1 As System.Windows.Forms.GroupBox
+    Private txtDeviceID As System.Windows.Forms.TextBox
+    Private txtBaudrate As System.Windows.Forms.TextBox
+    Private txtComPort As System.Windows.Forms.TextBox
+    Private txtPort As System.Windows.Forms.TextBox
+    Private txtIP As System.Windows.Forms.TextBox
+    Private lblDeviceID As System.Windows.Forms.Label
+    Private lblBaudrate As System.Windows.Forms.Label
+    Private lblComPort As System.Windows.Forms.Label
+    ''' <summary>
+    ''' WithEvents lets handler methods bind to this control's events through Handles. Removing the
+    ''' keyword breaks every Handles clause that names the field.
+    ''' </summary>
+    Friend WithEvents rbCOM As System.Windows.Forms.RadioButton
+    Friend WithEvents rbTCP As System.Windows.Forms.RadioButton
+    Private lblPort As System.Windows.Forms.Label
+    Private lblIP As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Like the other WithEvents buttons, this one's Click handler is bound by Handles. Renaming
+    ''' the field requires renaming it in those clauses too.
+    ''' </summary>
+    Friend WithEvents btnDisconnect As System.Windows.Forms.Button
+    Friend WithEvents btnConnect As System.Windows.Forms.Button
+    Private txtTimeout As System.Windows.Forms.TextBox
+    Private txtCommKey As System.Windows.Forms.TextBox
+    Private label2 As System.Windows.Forms.Label
+    Private label1 As System.Windows.Forms.Label
+    Private label3 As System.Windows.Forms.Label
+    Private label6 As System.Windows.Forms.Label
+    Private label5 As System.Windows.Forms.Label
+    Private lblUserName As System.Windows.Forms.Label
+    Private label10 As System.Windows.Forms.Label
+    Private label9 As System.Windows.Forms.Label
+    Private label8 As System.Windows.Forms.Label
+    Private txtUserID As System.Windows.Forms.TextBox
+    Private label11 As System.Windows.Forms.Label
+    Private txtStartTime As System.Windows.Forms.DateTimePicker
+    Private txtPrivilege As System.Windows.Forms.TextBox
+    Private txtCardNum As System.Windows.Forms.TextBox
+    Private txtPassword As System.Windows.Forms.TextBox
+    Private txtUserName As System.Windows.Forms.TextBox
+    Private txtMulticardGroup As System.Windows.Forms.TextBox
+    Friend WithEvents btnDelUser As System.Windows.Forms.Button
+    Friend WithEvents btnSetUser As System.Windows.Forms.Button
+    Friend WithEvents btnGetUser As System.Windows.Forms.Button
+    Friend WithEvents btnGetAllUser As System.Windows.Forms.Button
+    Private txtExpireTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btnDelAllUser As System.Windows.Forms.Button
+    Friend WithEvents btnDeleteAllAL As System.Windows.Forms.Button
+    Friend WithEvents btnDeleteUserAL As System.Windows.Forms.Button
+    Friend WithEvents btnSetUserAL As System.Windows.Forms.Button
+    Friend WithEvents btnGetAL As System.Windows.Forms.Button
+    Friend WithEvents btnGetAllAL As System.Windows.Forms.Button
+    Private txtALDoor As System.Windows.Forms.TextBox
+    Private txtALTimezone As System.Windows.Forms.TextBox
+    Private txtALUser As System.Windows.Forms.TextBox
+    Private label14 As System.Windows.Forms.Label
+    Private label15 As System.Windows.Forms.Label
+    Private label17 As System.Windows.Forms.Label
+    Friend WithEvents btnStopMonitor As System.Windows.Forms.Button
+    Friend WithEvents btnStartMonitor As System.Windows.Forms.Button
+    Private tabControl1 As System.Windows.Forms.TabControl
+    Private tabPage1 As System.Windows.Forms.TabPage
+    Private tabPage2 As System.Windows.Forms.TabPage
+    Private tabPage3 As System.Windows.Forms.TabPage
+    Private tabPage4 As System.Windows.Forms.TabPage
+    Private tabPage5 As System.Windows.Forms.TabPage
+    Private tabPage6 As System.Windows.Forms.TabPage
+    Private tabPage7 As System.Windows.Forms.TabPage
+    Private tabPage8 As System.Windows.Forms.TabPage
+    Private tabPage9 As System.Windows.Forms.TabPage
+    Private tabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents btnDelAllHoliday As System.Windows.Forms.Button
+    Friend WithEvents btnDeleteHoliday As System.Windows.Forms.Button
+    Private label4 As System.Windows.Forms.Label
+    Friend WithEvents btnSetHoliday As System.Windows.Forms.Button
+    Private label7 As System.Windows.Forms.Label
+    Friend WithEvents btnGetHoliday As System.Windows.Forms.Button
+    Private label12 As System.Windows.Forms.Label
+    Private txtLoop As System.Windows.Forms.TextBox
+    Private txtHoliday As System.Windows.Forms.TextBox
+    Private txtHolidayType As System.Windows.Forms.TextBox
+    Friend WithEvents btnGetAllHoliday As System.Windows.Forms.Button
+    Private tabPage11 As System.Windows.Forms.TabPage
+    Private txtSun1S As System.Windows.Forms.TextBox
+    Friend WithEvents btnSetTimezone As System.Windows.Forms.Button
+    Friend WithEvents btnGetTimezone As System.Windows.Forms.Button
+    Private label13 As System.Windows.Forms.Label
+    Private txtHol33E As System.Windows.Forms.TextBox
+    Private txtHol33S As System.Windows.Forms.TextBox
+    Private txtHol32E As System.Windows.Forms.TextBox
+    Private txtHol32S As System.Windows.Forms.TextBox
+    Private txtHol31E As System.Windows.Forms.TextBox
+    Private label34 As System.Windows.Forms.Label
+    Private txtHol31S As System.Windows.Forms.TextBox
+    Private txtHol23E As System.Windows.Forms.TextBox
+    Private txtHol23S As System.Windows.Forms.TextBox
+    Private txtHol22E As System.Windows.Forms.TextBox
+    Private txtHol22S As System.Windows.Forms.TextBox
+    Private txtHol21E As System.Windows.Forms.TextBox
+    Private label33 As System.Windows.Forms.Label
+    Private txtHol21S As System.Windows.Forms.TextBox
+    Private txtHol13E As System.Windows.Forms.TextBox
+    Private txtHol13S As System.Windows.Forms.TextBox
+    Private txtHol12E As System.Windows.Forms.TextBox
+    Private txtHol12S As System.Windows.Forms.TextBox
+    Private txtHol11E As System.Windows.Forms.TextBox
+    Private label32 As System.Windows.Forms.Label
+    Private txtHol11S As System.Windows.Forms.TextBox
+    Private txtSat3E As System.Windows.Forms.TextBox
+    Private txtSat3S As System.Windows.Forms.TextBox
+    Private txtSat2E As System.Windows.Forms.TextBox
+    Private txtSat2S As System.Windows.Forms.TextBox
+    Private txtSat1E As System.Windows.Forms.TextBox
+    Private label31 As System.Windows.Forms.Label
+    Private txtSat1S As System.Windows.Forms.TextBox
+    Private txtFri3E As System.Windows.Forms.TextBox
+    Private txtFri3S As System.Windows.Forms.TextBox
+    Private txtFri2E As System.Windows.Forms.TextBox
+    Private txtFri2S As System.Windows.Forms.TextBox
+    Private txtFri1E As System.Windows.Forms.TextBox
+    Private label30 As System.Windows.Forms.Label
+    Private txtFri1S As System.Windows.Forms.TextBox
+    Private txtThu3E As System.Windows.Forms.TextBox
+    Private txtThu3S As System.Windows.Forms.TextBox
+    Private txtThu2E As System.Windows.Forms.TextBox
+    Private txtThu2S As System.Windows.Forms.TextBox
+    Private txtThu1E As System.Windows.Forms.TextBox
+    Private label29 As System.Windows.Forms.Label
+    Private txtThu1S As System.Windows.Forms.TextBox
+    Private txtWed3E As System.Windows.Forms.TextBox
+    Private txtWed3S As System.Windows.Forms.TextBox
+    Private txtWed2E As System.Windows.Forms.TextBox
+    Private txtWed2S As System.Windows.Forms.TextBox
+    Private txtWed1E As System.Windows.Forms.TextBox
+    Private label28 As System.Windows.Forms.Label
+    Private txtWed1S As System.Windows.Forms.TextBox
+    Private txtTue3E As System.Windows.Forms.TextBox
+    Private txtTue3S As System.Windows.Forms.TextBox
+    Private txtTue2E As System.Windows.Forms.TextBox
+    Private txtTue2S As System.Windows.Forms.TextBox
+    Private txtTue1E As System.Windows.Forms.TextBox
+    Private label27 As System.Windows.Forms.Label
+    Private txtTue1S As System.Windows.Forms.TextBox
+    Private txtMon3E As System.Windows.Forms.TextBox
+    Private txtMon3S As System.Windows.Forms.TextBox
+    Private txtMon2E As System.Windows.Forms.TextBox
+    Private txtMon2S As System.Windows.Forms.TextBox
+    Private txtMon1E As System.Windows.Forms.TextBox
+    Private label18 As System.Windows.Forms.Label
+    Private txtMon1S As System.Windows.Forms.TextBox
+    Private txtSun3E As System.Windows.Forms.TextBox
+    Private txtSun3S As System.Windows.Forms.TextBox
+    Private txtSun2E As System.Windows.Forms.TextBox
+    Private txtSun2S As System.Windows.Forms.TextBox
+    Private txtSun1E As System.Windows.Forms.TextBox
+    Private label25 As System.Windows.Forms.Label
+    Private label26 As System.Windows.Forms.Label
+    Private label23 As System.Windows.Forms.Label
+    Private label24 As System.Windows.Forms.Label
+    Private label22 As System.Windows.Forms.Label
+    Private label21 As System.Windows.Forms.Label
+    Private label20 As System.Windows.Forms.Label
+    Private label19 As System.Windows.Forms.Label
+    Private label16 As System.Windows.Forms.Label
+    Friend WithEvents btnDeleteAllTimezone As System.Windows.Forms.Button
+    Friend WithEvents btnGetAllTimezone As System.Windows.Forms.Button
+    Friend WithEvents btnDeleteTimezone As System.Windows.Forms.Button
+    Private txtTimezoneID As System.Windows.Forms.TextBox
+    Private label35 As System.Windows.Forms.Label
+    Friend WithEvents btnDeleteAllGeneral As System.Windows.Forms.Button
+    Friend WithEvents btnGetAllGeneral As System.Windows.Forms.Button
+    Friend WithEvents btnDeleteGeneral As System.Windows.Forms.Button
+    Friend WithEvents btnSetGeneral As System.Windows.Forms.Button
+    Friend WithEvents btnGetGeneral As System.Windows.Forms.Button
+    Private label48 As System.Windows.Forms.Label
+    Private label47 As System.Windows.Forms.Label
+    Private label46 As System.Windows.Forms.Label
+    Private label45 As System.Windows.Forms.Label
+    Private label44 As System.Windows.Forms.Label
+    Private label43 As System.Windows.Forms.Label
+    Private txtGSecond As System.Windows.Forms.TextBox
+    Private txtGMinute As System.Windows.Forms.TextBox
+    Private txtGHour As System.Windows.Forms.TextBox
+    Private txtGDay As System.Windows.Forms.TextBox
+    Private txtGMonth As System.Windows.Forms.TextBox
+    Private txtGYear As System.Windows.Forms.TextBox
+    Private txtGInOut As System.Windows.Forms.TextBox
+    Private txtGEvent As System.Windows.Forms.TextBox
+    Private txtGDoor As System.Windows.Forms.TextBox
+    Private txtGVerify As System.Windows.Forms.TextBox
+    Private txtGCard As System.Windows.Forms.TextBox
+    Private txtGUser As System.Windows.Forms.TextBox
+    Private label42 As System.Windows.Forms.Label
+    Private label41 As System.Windows.Forms.Label
+    Private label40 As System.Windows.Forms.Label
+    Private label39 As System.Windows.Forms.Label
+    Private label38 As System.Windows.Forms.Label
+    Private label37 As System.Windows.Forms.Label
+    Private label36 As System.Windows.Forms.Label
+    Friend WithEvents btnDelAllFirst As System.Windows.Forms.Button
+    Friend WithEvents btnGetAllFirst As System.Windows.Forms.Button
+    Friend WithEvents btnDelFirst As System.Windows.Forms.Button
+    Friend WithEvents btnSetFirst As System.Windows.Forms.Button
+    Friend WithEvents btnGetFirst As System.Windows.Forms.Button
+    Private txtFirstTimezone As System.Windows.Forms.TextBox
+    Private txtFirstDoor As System.Windows.Forms.TextBox
+    Private txtFirstUser As System.Windows.Forms.TextBox
+    Private label51 As System.Windows.Forms.Label
+    Private label50 As System.Windows.Forms.Label
+    Private label49 As System.Windows.Forms.Label
+    Private txtMP5 As System.Windows.Forms.TextBox
+    Private label58 As System.Windows.Forms.Label
+    Private txtMP4 As System.Windows.Forms.TextBox
+    Private label57 As System.Windows.Forms.Label
+    Private txtMP3 As System.Windows.Forms.TextBox
+    Private label56 As System.Windows.Forms.Label
+    Private txtMP2 As System.Windows.Forms.TextBox
+    Private label55 As System.Windows.Forms.Label
+    Friend WithEvents btnDelAllMulti As System.Windows.Forms.Button
+    Friend WithEvents btnGetAllMulti As System.Windows.Forms.Button
+    Friend WithEvents btnDeleteMulti As System.Windows.Forms.Button
+    Friend WithEvents btnSetMulti As System.Windows.Forms.Button
+    Friend WithEvents btnGetMulti As System.Windows.Forms.Button
+    Private txtMP1 As System.Windows.Forms.TextBox
+    Private txtMDoor As System.Windows.Forms.TextBox
+    Private txtMIndex As System.Windows.Forms.TextBox
+    Private label52 As System.Windows.Forms.Label
+    Private label53 As System.Windows.Forms.Label
+    Private label54 As System.Windows.Forms.Label
+    Private txtLinkageOutTime As System.Windows.Forms.TextBox
+    Private label60 As System.Windows.Forms.Label
+    Private txtLinkageOutAdd As System.Windows.Forms.TextBox
+    Private label61 As System.Windows.Forms.Label
+    Private txtLinkageOutType As System.Windows.Forms.TextBox
+    Private label62 As System.Windows.Forms.Label
+    Friend WithEvents btnDelAllLinkage As System.Windows.Forms.Button
+    Friend WithEvents btnGetAllLinkage As System.Windows.Forms.Button
+    Friend WithEvents btnDelLinkage As System.Windows.Forms.Button
+    Friend WithEvents btnSetLinkage As System.Windows.Forms.Button
+    Friend WithEvents btnGetLinkage As System.Windows.Forms.Button
+    Private txtLinkageInAdd As System.Windows.Forms.TextBox
+    Private txtLinkageEvent As System.Windows.Forms.TextBox
+    Private txtLinkageIndex As System.Windows.Forms.TextBox
+    Private label63 As System.Windows.Forms.Label
+    Private label64 As System.Windows.Forms.Label
+    Private label65 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' This is one of the few text boxes declared WithEvents, so its events can be handled through
+    ''' Handles. The other text boxes cannot be wired that way.
+    ''' </summary>
+    Friend WithEvents txtTemplate As System.Windows.Forms.TextBox
+    Private label69 As System.Windows.Forms.Label
+    Friend WithEvents btnDelAllTemp As System.Windows.Forms.Button
+    Friend WithEvents btnGetAllTemp As System.Windows.Forms.Button
+    Friend WithEvents btnDelTemp As System.Windows.Forms.Button
+    Friend WithEvents btnSetTemp As System.Windows.Forms.Button
+    Friend WithEvents btnGetTemp As System.Windows.Forms.Button
+    Private txtTempValid As System.Windows.Forms.TextBox
+    Private txtTemplateFinger As System.Windows.Forms.TextBox
+    Private txtTemplateUser As System.Windows.Forms.TextBox
+    Private label70 As System.Windows.Forms.Label
+    Private label71 As System.Windows.Forms.Label
+    Private label72 As System.Windows.Forms.Label
+    Private txtCurrentStatus As System.Windows.Forms.TextBox
+    Friend WithEvents btnScanDevice As System.Windows.Forms.Button
+    Friend WithEvents btnChangeDevice As System.Windows.Forms.Button
+    Private txtNewSubnet As System.Windows.Forms.TextBox
+    Private txtNewGateway As System.Windows.Forms.TextBox
+    Private txtNewIP As System.Windows.Forms.TextBox
+    Private label68 As System.Windows.Forms.Label
+    Private label67 As System.Windows.Forms.Label
+    Private label66 As System.Windows.Forms.Label
+    Private label59 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Declared WithEvents, so selection changes in this list can drive handlers through Handles.
+    ''' cboDoorP and cboSysP are plain fields and cannot.
+    ''' </summary>
+    Friend WithEvents cboMAC As System.Windows.Forms.ComboBox
+    Private tabPage12 As System.Windows.Forms.TabPage
+    Private label77 As System.Windows.Forms.Label
+    Private txtDoorV As System.Windows.Forms.TextBox
+    Private groupBox3 As System.Windows.Forms.GroupBox
+    Private label75 As System.Windows.Forms.Label
+    Private label76 As System.Windows.Forms.Label
+    Private cboDoorP As System.Windows.Forms.ComboBox
+    Private txtDoorDNo As System.Windows.Forms.TextBox
+    Friend WithEvents btnDoorGet As System.Windows.Forms.Button
+    Friend WithEvents btnDoorSet As System.Windows.Forms.Button
+    Private groupBox2 As System.Windows.Forms.GroupBox
+    Private label74 As System.Windows.Forms.Label
+    Private label73 As System.Windows.Forms.Label
+    Private cboSysP As System.Windows.Forms.ComboBox
+    Private txtSysV As System.Windows.Forms.TextBox
+    Friend WithEvents btnSysGet As System.Windows.Forms.Button
+    Friend WithEvents btnSysSet As System.Windows.Forms.Button
+    Private groupBox4 As System.Windows.Forms.GroupBox
+    Private txtRemoteDoor As System.Windows.Forms.TextBox
+    Private label78 As System.Windows.Forms.Label
+    Friend WithEvents btnRestart As System.Windows.Forms.Button
+    Friend WithEvents btnOffAlarm As System.Windows.Forms.Button
+    Friend WithEvents btnRemoteOpen As System.Windows.Forms.Button
+    Friend WithEvents btnRemoteClose As System.Windows.Forms.Button
+    Private groupBox5 As System.Windows.Forms.GroupBox
+    Private label81 As System.Windows.Forms.Label
+    Private label82 As System.Windows.Forms.Label
+    Friend WithEvents btnSetLocalTime As System.Windows.Forms.Button
+    Private label83 As System.Windows.Forms.Label
+    Friend WithEvents btnSetTime As System.Windows.Forms.Button
+    Private label84 As System.Windows.Forms.Label
+    Private txtOptYear As System.Windows.Forms.TextBox
+    Private label85 As System.Windows.Forms.Label
+    Private txtOptMonth As System.Windows.Forms.TextBox
+    Private label86 As System.Windows.Forms.Label
+    Private txtOptDay As System.Windows.Forms.TextBox
+    Private txtOptSec As System.Windows.Forms.TextBox
+    Private txtOptHour As System.Windows.Forms.TextBox
+    Private txtOptMin As System.Windows.Forms.TextBox
+    Friend WithEvents btnClear As System.Windows.Forms.Button
+    ''' <summary>
+    ''' This button is declared WithEvents like the named buttons, so its handler is bound by
+    ''' Handles on Button1.
+    ''' </summary>
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+
+    ''' <summary>
+    ''' Dim at class level makes this field Private. A Boolean field starts as False, so the form
+    ''' counts as not connected until code sets it.
+    ''' </summary>
+    Dim bIsConnected As Boolean
+
+    ''' <summary>
+    ''' This reference is Nothing until it is assigned, so any member called on it before then
+    ''' throws a NullReferenceException.
+    ''' </summary>
+    Dim sdk As Ingressus.Ingressus
+    ''' <summary>
+    ''' A System.Windows.Forms.Timer raises Tick on the UI thread through the message loop. Its
+    ''' handler can therefore update controls directly, but a long handler blocks the form.
+    ''' </summary>
+    Dim monitorTimer As System.Windows.Forms.Timer
+    ''' <summary>
+    ''' The list is Nothing until it is created, so reading or adding to it before then throws a
+    ''' NullReferenceException.
+    ''' </summary>
+    Dim listDevice As List(Of ObjDevice)
+End Class
