@@ -3,7 +3,7 @@ Imports Ingressus
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             If IsDeviceConnected() Then
                 Dim strReader As String = sdk.GetSysOptions("DateTime")

@@ -370,4 +370,49 @@ Partial Public Class Form1
     ''' NullReferenceException.
     ''' </summary>
     Dim listDevice As List(Of ObjDevice)
+
+    Private Sub ShowCurrentStatus(ByVal text As String)
+        txtCurrentStatus.AppendText(text & vbCrLf)
+    End Sub
+
+    Private Function IsDeviceConnected() As Boolean
+        If Not bIsConnected Then ShowCurrentStatus("No device is connected")
+        Return bIsConnected
+    End Function
+
+    ' The IP/Port and Com Port/Baudrate boxes lie on the same spot: only the chosen link's show.
+    Private Sub rbTCP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbTCP.Click, rbCOM.Click, MyBase.Load
+        For Each box As Control In New Control() {lblIP, txtIP, lblPort, txtPort}
+            box.Visible = rbTCP.Checked
+        Next
+        For Each box As Control In New Control() {lblComPort, txtComPort, lblBaudrate, txtBaudrate}
+            box.Visible = rbCOM.Checked
+        Next
+    End Sub
+
+    Private Sub btnConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConnect.Click
+        Try
+            sdk = New Ingressus.Ingressus()
+            If rbTCP.Checked Then
+                bIsConnected = sdk.ConnectNet(txtIP.Text, CInt(txtPort.Text), CInt(txtDeviceID.Text), txtCommKey.Text, CInt(txtTimeout.Text))
+            Else
+                bIsConnected = sdk.ConnectCom(CInt(txtComPort.Text), CInt(txtBaudrate.Text), CInt(txtDeviceID.Text), txtCommKey.Text, CInt(txtTimeout.Text))
+            End If
+            ShowCurrentStatus(If(bIsConnected, "Connected to the device", "Unable to connect to the device"))
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnDisconnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisconnect.Click
+        Try
+            If IsDeviceConnected() Then
+                sdk.Disconnect()
+                bIsConnected = False
+                ShowCurrentStatus("Disconnected from the device")
+            End If
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
 End Class
