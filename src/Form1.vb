@@ -415,4 +415,126 @@ Partial Public Class Form1
             ShowCurrentStatus(ex.Message)
         End Try
     End Sub
+
+    ' The boxes of the record tab that holds the clicked button, its key boxes (the first keys of them) first.
+    ' The tab's text names the panel's table.
+    Private Function RecordBoxes(ByVal page As Control, ByRef keys As Integer) As Control()
+        keys = 1
+        Select Case page.Text
+            Case "User Info"
+                Return New Control() {txtUserID, txtUserName, txtPassword, txtCardNum, txtPrivilege, txtStartTime, txtExpireTime, txtMulticardGroup}
+            Case "User Template"
+                keys = 2
+                Return New Control() {txtTemplateUser, txtTemplateFinger, txtTempValid, txtTemplate}
+            Case "User Access Level"
+                keys = 2
+                Return New Control() {txtALUser, txtALDoor, txtALTimezone}
+            Case "Holiday"
+                Return New Control() {txtHoliday, txtHolidayType, txtLoop}
+            Case Else
+                Dim boxes As New List(Of Control) From {txtTimezoneID}
+                For Each day As String In New String() {"Sun", "Mon", "Tue", "Wed", "Thu", "Fri", "Sat", "Hol1", "Hol2", "Hol3"}
+                    For interval As Integer = 1 To 3
+                        boxes.Add(page.Controls("txt" & day & interval & "S"))
+                        boxes.Add(page.Controls("txt" & day & interval & "E"))
+                    Next
+                Next
+                Return boxes.ToArray()
+        End Select
+    End Function
+
+    ' The first count boxes as the panel's field=value data, a tab between fields; a box that should hold a number
+    ' and holds something else throws here (an empty one is left to the panel, which refuses an empty key).
+    Private Function RecordData(ByVal boxes As Control(), ByVal count As Integer) As String
+        Dim fields As New List(Of String)
+        For Each box As Control In boxes
+            If fields.Count = count Then Exit For
+            Dim value As String = box.Text
+            If TypeOf box Is DateTimePicker Then
+                value = CType(box, DateTimePicker).Value.ToString("yyyy-MM-dd")
+            ElseIf Array.IndexOf(New Control() {txtUserName, txtPassword, txtTemplate}, box) < 0 AndAlso value <> "" AndAlso Not Long.TryParse(value, Nothing) Then
+                Throw New FormatException(box.Name.Substring(3) & " must be a number")
+            End If
+            fields.Add(box.Name.Substring(3) & "=" & value)
+        Next
+        Return String.Join(vbTab, fields)
+    End Function
+
+    Private Sub ShowRecords(ByVal page As Control, ByVal records As String())
+        If records.Length = 0 Then ShowCurrentStatus(page.Text & ": no record found")
+        For Each record As String In records
+            ShowCurrentStatus(page.Text & ": " & record)
+        Next
+    End Sub
+
+    Private Sub btnSetUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetUser.Click, btnSetTemp.Click, btnSetUserAL.Click, btnSetHoliday.Click, btnSetTimezone.Click
+        Try
+            If IsDeviceConnected() Then
+                Dim page As Control = CType(sender, Control).Parent
+                Dim boxes As Control() = RecordBoxes(page, 0)
+                sdk.SetDeviceData(page.Text, RecordData(boxes, boxes.Length))
+                ShowCurrentStatus(page.Text & ": record set")
+            End If
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    ' Fills the tab's boxes from the first record found with the tab's key.
+    Private Sub btnGetUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetUser.Click, btnGetTemp.Click, btnGetAL.Click, btnGetHoliday.Click, btnGetTimezone.Click
+        Try
+            If IsDeviceConnected() Then
+                Dim page As Control = CType(sender, Control).Parent
+                Dim keys As Integer
+                Dim boxes As Control() = RecordBoxes(page, keys)
+                Dim records As String() = sdk.GetDeviceData(page.Text, RecordData(boxes, keys))
+                ShowRecords(page, records)
+                If records.Length > 0 Then
+                    For Each field As String In records(0).Split(vbTab(0))
+                        Dim box As Control = page.Controls("txt" & field.Split("="c)(0))
+                        Dim value As String = field.Substring(field.IndexOf("="c) + 1)
+                        If TypeOf box Is DateTimePicker Then CType(box, DateTimePicker).Value = Date.Parse(value) Else box.Text = value
+                    Next
+                End If
+            End If
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnDelUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelUser.Click, btnDelTemp.Click, btnDeleteUserAL.Click, btnDeleteHoliday.Click, btnDeleteTimezone.Click
+        Try
+            If IsDeviceConnected() Then
+                Dim page As Control = CType(sender, Control).Parent
+                Dim keys As Integer
+                Dim boxes As Control() = RecordBoxes(page, keys)
+                ShowCurrentStatus(page.Text & ": " & sdk.DeleteDeviceData(page.Text, RecordData(boxes, keys)) & " record(s) deleted")
+            End If
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnGetAllUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetAllUser.Click, btnGetAllTemp.Click, btnGetAllAL.Click, btnGetAllHoliday.Click, btnGetAllTimezone.Click
+        Try
+            If IsDeviceConnected() Then
+                Dim page As Control = CType(sender, Control).Parent
+                ShowRecords(page, sdk.GetAllDeviceData(page.Text))
+            End If
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnDelAllUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelAllUser.Click, btnDelAllTemp.Click, btnDeleteAllAL.Click, btnDelAllHoliday.Click, btnDeleteAllTimezone.Click
+        Try
+            If IsDeviceConnected() Then
+                Dim page As Control = CType(sender, Control).Parent
+                sdk.DeleteAllDeviceData(page.Text)
+                ShowCurrentStatus(page.Text & ": all records deleted")
+            End If
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
 End Class

@@ -33,6 +33,15 @@ Public MustInherit Class FormTest
         End Get
     End Property
 
+    Private seen As Integer
+
+    ''' <summary>The status lines shown since the last call.</summary>
+    Protected Function Said() As String
+        Dim text As String = Status.Substring(seen)
+        seen = Status.Length
+        Return text
+    End Function
+
     Protected Sub Connect()
         Box("txtIP").Text = "127.0.0.1"
         Click("btnConnect")

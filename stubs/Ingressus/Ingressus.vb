@@ -28,6 +28,41 @@ Public Class Ingressus
         Return (days * 86400 + now.Hour * 3600 + now.Minute * 60 + now.Second).ToString()
     End Function
 
+    ''' <summary>Writes a record, field=value pairs split by tabs, over the one with the same key.</summary>
+    Public Sub SetDeviceData(ByVal table As String, ByVal data As String)
+        CheckConnected()
+        Dim key As New List(Of String)
+        For Each name As String In Panel.Keys(table)
+            Dim pair As String = Array.Find(data.Split(ControlChars.Tab), Function(p) p.StartsWith(name & "="))
+            If pair Is Nothing OrElse pair = name & "=" Then Throw New ArgumentException("The key field " & name & " is empty")
+            key.Add(pair)
+        Next
+        Panel.Table(table).RemoveAll(Function(r) Panel.Matches(r, String.Join(ControlChars.Tab, key)))
+        Panel.Table(table).Add(data)
+    End Sub
+
+    ''' <summary>The records that hold every field=value pair of the query.</summary>
+    Public Function GetDeviceData(ByVal table As String, ByVal query As String) As String()
+        CheckConnected()
+        Return Panel.Table(table).FindAll(Function(r) Panel.Matches(r, query)).ToArray()
+    End Function
+
+    ''' <summary>Removes the records that hold every field=value pair of the query; returns how many.</summary>
+    Public Function DeleteDeviceData(ByVal table As String, ByVal query As String) As Integer
+        CheckConnected()
+        Return Panel.Table(table).RemoveAll(Function(r) Panel.Matches(r, query))
+    End Function
+
+    Public Function GetAllDeviceData(ByVal table As String) As String()
+        CheckConnected()
+        Return Panel.Table(table).ToArray()
+    End Function
+
+    Public Sub DeleteAllDeviceData(ByVal table As String)
+        CheckConnected()
+        Panel.Table(table).Clear()
+    End Sub
+
     Private Sub CheckConnected()
         If Not connected Then Throw New InvalidOperationException("The device is not connected")
     End Sub

@@ -7,4 +7,26 @@ Friend Class Panel
     Public Shared ReadOnly BaudRate As Integer = 115200
     Public Shared ReadOnly DeviceID As Integer = 1
     Public Shared ReadOnly CommKey As String = ""
+
+    ''' <summary>The key fields of each table the panel keeps.</summary>
+    Public Shared ReadOnly Keys As New Dictionary(Of String, String()) From {
+        {"User Info", {"UserID"}}, {"User Template", {"TemplateUser", "TemplateFinger"}},
+        {"User Access Level", {"ALUser", "ALDoor"}}, {"Holiday", {"Holiday"}}, {"Timezone", {"TimezoneID"}}}
+
+    Private Shared ReadOnly Tables As New Dictionary(Of String, List(Of String))
+
+    ''' <summary>The records of a table, each as field=value pairs split by tabs.</summary>
+    Public Shared Function Table(ByVal name As String) As List(Of String)
+        If Not Keys.ContainsKey(name) Then Throw New ArgumentException("The panel has no table " & name)
+        If Not Tables.ContainsKey(name) Then Tables(name) = New List(Of String)
+        Return Tables(name)
+    End Function
+
+    ''' <summary>True when the record holds every field=value pair of the query.</summary>
+    Public Shared Function Matches(ByVal record As String, ByVal query As String) As Boolean
+        For Each pair As String In query.Split(ControlChars.Tab)
+            If Array.IndexOf(record.Split(ControlChars.Tab), pair) < 0 Then Return False
+        Next
+        Return True
+    End Function
 End Class

@@ -1,0 +1,77 @@
+Public Class RecordTabTests
+    Inherits FormTest
+
+    ''' <summary>
+    ''' Sets two records that differ in their key and in one other box, gets the first back into that box, lists
+    ''' both, deletes the second and then all.
+    ''' </summary>
+    Private Sub CheckTab(ByVal setButton As String, ByVal getButton As String, ByVal getAllButton As String,
+                         ByVal deleteButton As String, ByVal deleteAllButton As String, ByVal key As String,
+                         ByVal other As String, ByVal first As String, ByVal second As String)
+        Connect()
+        Click(deleteAllButton)
+        Box(key).Text = "1"
+        Type(other, first)
+        Dim shown As String = Box(other).Text
+        Click(setButton)
+        Box(key).Text = "2"
+        Type(other, second)
+        Click(setButton)
+        Box(key).Text = "1"
+        Said()
+        Click(getButton)
+        Assert.Equal(shown, Box(other).Text)
+        Assert.Single(Said().Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries))
+        Click(getAllButton)
+        Assert.Equal(2, Said().Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Length)
+        Box(key).Text = "2"
+        Click(deleteButton)
+        Assert.EndsWith(": 1 record(s) deleted" & vbCrLf, Said())
+        Click(getButton)
+        Assert.EndsWith(": no record found" & vbCrLf, Said())
+        Click(deleteAllButton)
+        Click(getAllButton)
+        Assert.EndsWith(": no record found" & vbCrLf, Said())
+    End Sub
+
+    Private Sub Type(ByVal name As String, ByVal value As String)
+        If TypeOf Box(name) Is DateTimePicker Then CType(Box(name), DateTimePicker).Value = Date.Parse(value) Else Box(name).Text = value
+    End Sub
+
+    <Fact>
+    Public Sub UserInfo()
+        CheckTab("btnSetUser", "btnGetUser", "btnGetAllUser", "btnDelUser", "btnDelAllUser", "txtUserID", "txtExpireTime", "2030-01-11", "2031-02-22")
+    End Sub
+
+    <Fact>
+    Public Sub UserTemplate()
+        CheckTab("btnSetTemp", "btnGetTemp", "btnGetAllTemp", "btnDelTemp", "btnDelAllTemp", "txtTemplateFinger", "txtTemplate", "AAEC=", "AwQF")
+    End Sub
+
+    <Fact>
+    Public Sub UserAccessLevel()
+        CheckTab("btnSetUserAL", "btnGetAL", "btnGetAllAL", "btnDeleteUserAL", "btnDeleteAllAL", "txtALDoor", "txtALTimezone", "11", "22")
+    End Sub
+
+    <Fact>
+    Public Sub Holiday()
+        CheckTab("btnSetHoliday", "btnGetHoliday", "btnGetAllHoliday", "btnDeleteHoliday", "btnDelAllHoliday", "txtHoliday", "txtLoop", "11", "22")
+    End Sub
+
+    <Fact>
+    Public Sub Timezone()
+        CheckTab("btnSetTimezone", "btnGetTimezone", "btnGetAllTimezone", "btnDeleteTimezone", "btnDeleteAllTimezone", "txtTimezoneID", "txtHol33E", "1130", "2200")
+    End Sub
+
+    <Fact>
+    Public Sub AGetOfAKeyWithoutRecordAndANonNumericKeyOnlySaySo()
+        Connect()
+        Click("btnDelAllHoliday")
+        Said()
+        Click("btnGetHoliday")
+        Assert.Equal("Holiday: no record found" & vbCrLf, Said())
+        Box("txtALUser").Text = "abc"
+        Click("btnSetUserAL")
+        Assert.Equal("ALUser must be a number" & vbCrLf, Said())
+    End Sub
+End Class
