@@ -407,6 +407,7 @@ Partial Public Class Form1
     Private Sub btnDisconnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisconnect.Click
         Try
             If IsDeviceConnected() Then
+                If btnStopMonitor.Enabled Then btnStopMonitor_Click(sender, e)
                 sdk.Disconnect()
                 bIsConnected = False
                 ShowCurrentStatus("Disconnected from the device")
@@ -431,6 +432,15 @@ Partial Public Class Form1
                 Return New Control() {txtALUser, txtALDoor, txtALTimezone}
             Case "Holiday"
                 Return New Control() {txtHoliday, txtHolidayType, txtLoop}
+            Case "General Log"
+                Return New Control() {txtGUser, txtGCard, txtGVerify, txtGDoor, txtGEvent, txtGInOut, txtGYear, txtGMonth, txtGDay, txtGHour, txtGMinute, txtGSecond}
+            Case "First Card"
+                keys = 2
+                Return New Control() {txtFirstUser, txtFirstDoor, txtFirstTimezone}
+            Case "MultiCard"
+                Return New Control() {txtMIndex, txtMDoor, txtMP1, txtMP2, txtMP3, txtMP4, txtMP5}
+            Case "Fire Alarm"
+                Return New Control() {txtLinkageIndex, txtLinkageEvent, txtLinkageInAdd, txtLinkageOutType, txtLinkageOutAdd, txtLinkageOutTime}
             Case Else
                 Dim boxes As New List(Of Control) From {txtTimezoneID}
                 For Each day As String In New String() {"Sun", "Mon", "Tue", "Wed", "Thu", "Fri", "Sat", "Hol1", "Hol2", "Hol3"}
@@ -467,7 +477,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub btnSetUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetUser.Click, btnSetTemp.Click, btnSetUserAL.Click, btnSetHoliday.Click, btnSetTimezone.Click
+    Private Sub btnSetUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetUser.Click, btnSetTemp.Click, btnSetUserAL.Click, btnSetHoliday.Click, btnSetTimezone.Click, btnSetGeneral.Click, btnSetFirst.Click, btnSetMulti.Click, btnSetLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
@@ -481,7 +491,7 @@ Partial Public Class Form1
     End Sub
 
     ' Fills the tab's boxes from the first record found with the tab's key.
-    Private Sub btnGetUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetUser.Click, btnGetTemp.Click, btnGetAL.Click, btnGetHoliday.Click, btnGetTimezone.Click
+    Private Sub btnGetUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetUser.Click, btnGetTemp.Click, btnGetAL.Click, btnGetHoliday.Click, btnGetTimezone.Click, btnGetGeneral.Click, btnGetFirst.Click, btnGetMulti.Click, btnGetLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
@@ -502,7 +512,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub btnDelUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelUser.Click, btnDelTemp.Click, btnDeleteUserAL.Click, btnDeleteHoliday.Click, btnDeleteTimezone.Click
+    Private Sub btnDelUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelUser.Click, btnDelTemp.Click, btnDeleteUserAL.Click, btnDeleteHoliday.Click, btnDeleteTimezone.Click, btnDeleteGeneral.Click, btnDelFirst.Click, btnDeleteMulti.Click, btnDelLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
@@ -515,7 +525,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub btnGetAllUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetAllUser.Click, btnGetAllTemp.Click, btnGetAllAL.Click, btnGetAllHoliday.Click, btnGetAllTimezone.Click
+    Private Sub btnGetAllUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetAllUser.Click, btnGetAllTemp.Click, btnGetAllAL.Click, btnGetAllHoliday.Click, btnGetAllTimezone.Click, btnGetAllGeneral.Click, btnGetAllFirst.Click, btnGetAllMulti.Click, btnGetAllLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
@@ -526,12 +536,47 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub btnDelAllUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelAllUser.Click, btnDelAllTemp.Click, btnDeleteAllAL.Click, btnDelAllHoliday.Click, btnDeleteAllTimezone.Click
+    Private Sub btnDelAllUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelAllUser.Click, btnDelAllTemp.Click, btnDeleteAllAL.Click, btnDelAllHoliday.Click, btnDeleteAllTimezone.Click, btnDeleteAllGeneral.Click, btnDelAllFirst.Click, btnDelAllMulti.Click, btnDelAllLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
                 sdk.DeleteAllDeviceData(page.Text)
                 ShowCurrentStatus(page.Text & ": all records deleted")
+            End If
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnStartMonitor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartMonitor.Click
+        Try
+            If IsDeviceConnected() Then
+                monitorTimer = New System.Windows.Forms.Timer() With {.Interval = 1000}
+                AddHandler monitorTimer.Tick, AddressOf monitorTimer_Tick
+                monitorTimer.Start()
+                btnStartMonitor.Enabled = False
+                btnStopMonitor.Enabled = True
+                ShowCurrentStatus("Monitoring started")
+            End If
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnStopMonitor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopMonitor.Click
+        monitorTimer.Stop()
+        btnStartMonitor.Enabled = True
+        btnStopMonitor.Enabled = False
+        ShowCurrentStatus("Monitoring paused")
+    End Sub
+
+    ' Shows the events the device has had since the last tick.
+    Private Sub monitorTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            If IsDeviceConnected() Then
+                For Each record As String In sdk.GetRealTimeEvents()
+                    ShowCurrentStatus("Real-time event: " & record)
+                Next
             End If
         Catch ex As Exception
             ShowCurrentStatus(ex.Message)

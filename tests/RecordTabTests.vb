@@ -21,9 +21,9 @@ Public Class RecordTabTests
         Said()
         Click(getButton)
         Assert.Equal(shown, Box(other).Text)
-        Assert.Single(Said().Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries))
+        Assert.Equal(1, Lines(Said()))
         Click(getAllButton)
-        Assert.Equal(2, Said().Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Length)
+        Assert.Equal(2, Lines(Said()))
         Box(key).Text = "2"
         Click(deleteButton)
         Assert.EndsWith(": 1 record(s) deleted" & vbCrLf, Said())
@@ -33,6 +33,10 @@ Public Class RecordTabTests
         Click(getAllButton)
         Assert.EndsWith(": no record found" & vbCrLf, Said())
     End Sub
+
+    Private Shared Function Lines(ByVal text As String) As Integer
+        Return text.Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Length
+    End Function
 
     Private Sub Type(ByVal name As String, ByVal value As String)
         If TypeOf Box(name) Is DateTimePicker Then CType(Box(name), DateTimePicker).Value = Date.Parse(value) Else Box(name).Text = value
@@ -61,6 +65,54 @@ Public Class RecordTabTests
     <Fact>
     Public Sub Timezone()
         CheckTab("btnSetTimezone", "btnGetTimezone", "btnGetAllTimezone", "btnDeleteTimezone", "btnDeleteAllTimezone", "txtTimezoneID", "txtHol33E", "1130", "2200")
+    End Sub
+
+    <Fact>
+    Public Sub GeneralLogKeepsEveryRecordOfAUser()
+        CheckTab("btnSetGeneral", "btnGetGeneral", "btnGetAllGeneral", "btnDeleteGeneral", "btnDeleteAllGeneral", "txtGUser", "txtGCard", "11", "22")
+        Click("btnSetGeneral")
+        Click("btnSetGeneral")
+        Said()
+        Click("btnGetGeneral")
+        Assert.Equal(2, Lines(Said()))
+    End Sub
+
+    <Fact>
+    Public Sub FirstCard()
+        CheckTab("btnSetFirst", "btnGetFirst", "btnGetAllFirst", "btnDelFirst", "btnDelAllFirst", "txtFirstDoor", "txtFirstTimezone", "11", "22")
+    End Sub
+
+    <Fact>
+    Public Sub MultiCard()
+        CheckTab("btnSetMulti", "btnGetMulti", "btnGetAllMulti", "btnDeleteMulti", "btnDelAllMulti", "txtMIndex", "txtMP5", "11", "22")
+    End Sub
+
+    <Fact>
+    Public Sub FireAlarm()
+        CheckTab("btnSetLinkage", "btnGetLinkage", "btnGetAllLinkage", "btnDelLinkage", "btnDelAllLinkage", "txtLinkageIndex", "txtLinkageOutTime", "11", "22")
+    End Sub
+
+    Private Shared Sub WaitForTicks()
+        Dim until As Date = Now.AddSeconds(2.5)
+        While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    <Fact>
+    Public Sub MonitoringShowsEachNewGeneralLogRecordOnceUntilPaused()
+        Connect()
+        Click("btnStartMonitor")
+        Box("txtGUser").Text = "4242"
+        Click("btnSetGeneral")
+        WaitForTicks()
+        Click("btnStopMonitor")
+        Box("txtGUser").Text = "4343"
+        Click("btnSetGeneral")
+        WaitForTicks()
+        Assert.Equal(2, Status.Split(New String() {"Real-time event: GUser=4242" & vbTab}, StringSplitOptions.None).Length)
+        Assert.DoesNotContain("Real-time event: GUser=4343", Status)
     End Sub
 
     <Fact>

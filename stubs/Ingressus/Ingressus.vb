@@ -28,7 +28,10 @@ Public Class Ingressus
         Return (days * 86400 + now.Hour * 3600 + now.Minute * 60 + now.Second).ToString()
     End Function
 
-    ''' <summary>Writes a record, field=value pairs split by tabs, over the one with the same key.</summary>
+    ''' <summary>
+    ''' Writes a record, field=value pairs split by tabs, over the one with the same key; the general log keeps
+    ''' every record and reports it as a real-time event.
+    ''' </summary>
     Public Sub SetDeviceData(ByVal table As String, ByVal data As String)
         CheckConnected()
         Dim key As New List(Of String)
@@ -37,7 +40,11 @@ Public Class Ingressus
             If pair Is Nothing OrElse pair = name & "=" Then Throw New ArgumentException("The key field " & name & " is empty")
             key.Add(pair)
         Next
-        Panel.Table(table).RemoveAll(Function(r) Panel.Matches(r, String.Join(ControlChars.Tab, key)))
+        If table = "General Log" Then
+            Panel.Events.Add(data)
+        Else
+            Panel.Table(table).RemoveAll(Function(r) Panel.Matches(r, String.Join(ControlChars.Tab, key)))
+        End If
         Panel.Table(table).Add(data)
     End Sub
 
@@ -62,6 +69,14 @@ Public Class Ingressus
         CheckConnected()
         Panel.Table(table).Clear()
     End Sub
+
+    ''' <summary>The general-log records written since the last call, each once.</summary>
+    Public Function GetRealTimeEvents() As String()
+        CheckConnected()
+        Dim events As String() = Panel.Events.ToArray()
+        Panel.Events.Clear()
+        Return events
+    End Function
 
     Private Sub CheckConnected()
         If Not connected Then Throw New InvalidOperationException("The device is not connected")

@@ -11,7 +11,12 @@ Friend Class Panel
     ''' <summary>The key fields of each table the panel keeps.</summary>
     Public Shared ReadOnly Keys As New Dictionary(Of String, String()) From {
         {"User Info", {"UserID"}}, {"User Template", {"TemplateUser", "TemplateFinger"}},
-        {"User Access Level", {"ALUser", "ALDoor"}}, {"Holiday", {"Holiday"}}, {"Timezone", {"TimezoneID"}}}
+        {"User Access Level", {"ALUser", "ALDoor"}}, {"Holiday", {"Holiday"}}, {"Timezone", {"TimezoneID"}},
+        {"General Log", {"GUser"}}, {"First Card", {"FirstUser", "FirstDoor"}}, {"MultiCard", {"MIndex"}},
+        {"Fire Alarm", {"LinkageIndex"}}}
+
+    ''' <summary>The general-log records written since the last poll of real-time events.</summary>
+    Public Shared ReadOnly Events As New List(Of String)
 
     Private Shared ReadOnly Tables As New Dictionary(Of String, List(Of String))
 
