@@ -417,7 +417,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    ' The boxes of the record tab that holds the clicked button, its key boxes (the first keys of them) first.
+    ' The boxes of the record tab that holds the clicked button; the first keys of them hold the record's key.
     ' The tab's text names the panel's table.
     Private Function RecordBoxes(ByVal page As Control, ByRef keys As Integer) As Control()
         keys = 1
@@ -441,7 +441,7 @@ Partial Public Class Form1
                 Return New Control() {txtMIndex, txtMDoor, txtMP1, txtMP2, txtMP3, txtMP4, txtMP5}
             Case "Fire Alarm"
                 Return New Control() {txtLinkageIndex, txtLinkageEvent, txtLinkageInAdd, txtLinkageOutType, txtLinkageOutAdd, txtLinkageOutTime}
-            Case Else
+            Case Else ' Timezone
                 Dim boxes As New List(Of Control) From {txtTimezoneID}
                 For Each day As String In New String() {"Sun", "Mon", "Tue", "Wed", "Thu", "Fri", "Sat", "Hol1", "Hol2", "Hol3"}
                     For interval As Integer = 1 To 3
@@ -501,9 +501,9 @@ Partial Public Class Form1
                 ShowRecords(page, records)
                 If records.Length > 0 Then
                     For Each field As String In records(0).Split(vbTab(0))
-                        Dim box As Control = page.Controls("txt" & field.Split("="c)(0))
-                        Dim value As String = field.Substring(field.IndexOf("="c) + 1)
-                        If TypeOf box Is DateTimePicker Then CType(box, DateTimePicker).Value = Date.Parse(value) Else box.Text = value
+                        Dim pair As String() = field.Split(New Char() {"="c}, 2)
+                        Dim box As Control = page.Controls("txt" & pair(0))
+                        If TypeOf box Is DateTimePicker Then CType(box, DateTimePicker).Value = Date.Parse(pair(1)) Else box.Text = pair(1)
                     Next
                 End If
             End If
@@ -577,6 +577,51 @@ Partial Public Class Form1
                 For Each record As String In sdk.GetRealTimeEvents()
                     ShowCurrentStatus("Real-time event: " & record)
                 Next
+            End If
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    ' Asks the network for devices; no connection is needed.
+    Private Sub btnScanDevice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScanDevice.Click
+        Try
+            listDevice = New List(Of ObjDevice)
+            cboMAC.Items.Clear()
+            For Each found As String In Ingressus.Ingressus.SearchDevices()
+                Dim device As New ObjDevice()
+                For Each field As String In found.Split(vbTab(0))
+                    Dim pair As String() = field.Split(New Char() {"="c}, 2)
+                    CallByName(device, pair(0), CallType.Let, pair(1))
+                Next
+                listDevice.Add(device)
+                cboMAC.Items.Add(device.MAC)
+                ShowCurrentStatus("Device found: " & found)
+            Next
+            For Each box As Control In New Control() {cboMAC, txtNewIP, txtNewGateway, txtNewSubnet, btnChangeDevice}
+                box.Enabled = listDevice.Count > 0
+            Next
+            If listDevice.Count = 0 Then ShowCurrentStatus("No device found") Else cboMAC.SelectedIndex = 0
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnChangeDevice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeDevice.Click
+        Try
+            Dim device As ObjDevice = listDevice(cboMAC.SelectedIndex)
+            Ingressus.Ingressus.ModifyIPAddress(device.MAC, txtNewIP.Text, txtNewGateway.Text, txtNewSubnet.Text)
+            ShowCurrentStatus("Device " & device.MAC & " now has IP " & txtNewIP.Text & ", gateway " & txtNewGateway.Text & ", subnet " & txtNewSubnet.Text)
+        Catch ex As Exception
+            ShowCurrentStatus(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnDoorGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDoorGet.Click
+        Try
+            If IsDeviceConnected() Then
+                txtDoorV.Text = sdk.GetDoorOptions(CInt(txtDoorDNo.Text), cboDoorP.Text)
+                ShowCurrentStatus("Door " & txtDoorDNo.Text & " " & cboDoorP.Text & " : " & txtDoorV.Text)
             End If
         Catch ex As Exception
             ShowCurrentStatus(ex.Message)

@@ -5,9 +5,18 @@ Public Class RecordTabTests
     ''' Sets two records that differ in their key and in one other box, gets the first back into that box, lists
     ''' both, deletes the second and then all.
     ''' </summary>
-    Private Sub CheckTab(ByVal setButton As String, ByVal getButton As String, ByVal getAllButton As String,
-                         ByVal deleteButton As String, ByVal deleteAllButton As String, ByVal key As String,
-                         ByVal other As String, ByVal first As String, ByVal second As String)
+    <Theory>
+    <InlineData("btnSetUser", "btnGetUser", "btnGetAllUser", "btnDelUser", "btnDelAllUser", "txtUserID", "txtExpireTime", "2030-01-11", "2031-02-22")>
+    <InlineData("btnSetTemp", "btnGetTemp", "btnGetAllTemp", "btnDelTemp", "btnDelAllTemp", "txtTemplateFinger", "txtTemplate", "AAEC=", "AwQF")>
+    <InlineData("btnSetUserAL", "btnGetAL", "btnGetAllAL", "btnDeleteUserAL", "btnDeleteAllAL", "txtALDoor", "txtALTimezone", "11", "22")>
+    <InlineData("btnSetHoliday", "btnGetHoliday", "btnGetAllHoliday", "btnDeleteHoliday", "btnDelAllHoliday", "txtHoliday", "txtLoop", "11", "22")>
+    <InlineData("btnSetTimezone", "btnGetTimezone", "btnGetAllTimezone", "btnDeleteTimezone", "btnDeleteAllTimezone", "txtTimezoneID", "txtHol33E", "1130", "2200")>
+    <InlineData("btnSetFirst", "btnGetFirst", "btnGetAllFirst", "btnDelFirst", "btnDelAllFirst", "txtFirstDoor", "txtFirstTimezone", "11", "22")>
+    <InlineData("btnSetMulti", "btnGetMulti", "btnGetAllMulti", "btnDeleteMulti", "btnDelAllMulti", "txtMIndex", "txtMP5", "11", "22")>
+    <InlineData("btnSetLinkage", "btnGetLinkage", "btnGetAllLinkage", "btnDelLinkage", "btnDelAllLinkage", "txtLinkageIndex", "txtLinkageOutTime", "11", "22")>
+    Public Sub SetGetListAndDelete(ByVal setButton As String, ByVal getButton As String, ByVal getAllButton As String,
+                                   ByVal deleteButton As String, ByVal deleteAllButton As String, ByVal key As String,
+                                   ByVal other As String, ByVal first As String, ByVal second As String)
         Connect()
         Click(deleteAllButton)
         Box(key).Text = "1"
@@ -43,53 +52,13 @@ Public Class RecordTabTests
     End Sub
 
     <Fact>
-    Public Sub UserInfo()
-        CheckTab("btnSetUser", "btnGetUser", "btnGetAllUser", "btnDelUser", "btnDelAllUser", "txtUserID", "txtExpireTime", "2030-01-11", "2031-02-22")
-    End Sub
-
-    <Fact>
-    Public Sub UserTemplate()
-        CheckTab("btnSetTemp", "btnGetTemp", "btnGetAllTemp", "btnDelTemp", "btnDelAllTemp", "txtTemplateFinger", "txtTemplate", "AAEC=", "AwQF")
-    End Sub
-
-    <Fact>
-    Public Sub UserAccessLevel()
-        CheckTab("btnSetUserAL", "btnGetAL", "btnGetAllAL", "btnDeleteUserAL", "btnDeleteAllAL", "txtALDoor", "txtALTimezone", "11", "22")
-    End Sub
-
-    <Fact>
-    Public Sub Holiday()
-        CheckTab("btnSetHoliday", "btnGetHoliday", "btnGetAllHoliday", "btnDeleteHoliday", "btnDelAllHoliday", "txtHoliday", "txtLoop", "11", "22")
-    End Sub
-
-    <Fact>
-    Public Sub Timezone()
-        CheckTab("btnSetTimezone", "btnGetTimezone", "btnGetAllTimezone", "btnDeleteTimezone", "btnDeleteAllTimezone", "txtTimezoneID", "txtHol33E", "1130", "2200")
-    End Sub
-
-    <Fact>
     Public Sub GeneralLogKeepsEveryRecordOfAUser()
-        CheckTab("btnSetGeneral", "btnGetGeneral", "btnGetAllGeneral", "btnDeleteGeneral", "btnDeleteAllGeneral", "txtGUser", "txtGCard", "11", "22")
+        SetGetListAndDelete("btnSetGeneral", "btnGetGeneral", "btnGetAllGeneral", "btnDeleteGeneral", "btnDeleteAllGeneral", "txtGUser", "txtGCard", "11", "22")
         Click("btnSetGeneral")
         Click("btnSetGeneral")
         Said()
         Click("btnGetGeneral")
         Assert.Equal(2, Lines(Said()))
-    End Sub
-
-    <Fact>
-    Public Sub FirstCard()
-        CheckTab("btnSetFirst", "btnGetFirst", "btnGetAllFirst", "btnDelFirst", "btnDelAllFirst", "txtFirstDoor", "txtFirstTimezone", "11", "22")
-    End Sub
-
-    <Fact>
-    Public Sub MultiCard()
-        CheckTab("btnSetMulti", "btnGetMulti", "btnGetAllMulti", "btnDeleteMulti", "btnDelAllMulti", "txtMIndex", "txtMP5", "11", "22")
-    End Sub
-
-    <Fact>
-    Public Sub FireAlarm()
-        CheckTab("btnSetLinkage", "btnGetLinkage", "btnGetAllLinkage", "btnDelLinkage", "btnDelAllLinkage", "txtLinkageIndex", "txtLinkageOutTime", "11", "22")
     End Sub
 
     Private Shared Sub WaitForTicks()

@@ -78,6 +78,27 @@ Public Class Ingressus
         Return events
     End Function
 
+    ''' <summary>The devices that answer a scan of the network, each as field=value pairs split by tabs.</summary>
+    Public Shared Function SearchDevices() As String()
+        Return New String() {String.Join(ControlChars.Tab, "MAC=" & Panel.MAC, "SerialNum=" & Panel.SerialNum, "IPAddress=" & Panel.IPAddress,
+                                         "Gateway=" & Panel.Gateway, "Subnet=" & Panel.Subnet, "Firmware=" & Panel.Firmware, "Model=" & Panel.Model)}
+    End Function
+
+    ''' <summary>Gives the device with that MAC a new IP address, gateway and subnet.</summary>
+    Public Shared Sub ModifyIPAddress(ByVal mac As String, ByVal ip As String, ByVal gateway As String, ByVal subnet As String)
+        If mac <> Panel.MAC Then Throw New ArgumentException("No device has the MAC " & mac)
+        Panel.IPAddress = Net.IPAddress.Parse(ip).ToString()
+        Panel.Gateway = Net.IPAddress.Parse(gateway).ToString()
+        Panel.Subnet = Net.IPAddress.Parse(subnet).ToString()
+    End Sub
+
+    Public Function GetDoorOptions(ByVal door As Integer, ByVal name As String) As String
+        CheckConnected()
+        If door < 1 OrElse door > Panel.Doors Then Throw New ArgumentException("The panel has no door " & door)
+        If Not Panel.DoorOptions.ContainsKey(name) Then Throw New ArgumentException("The doors have no option " & name)
+        Return Panel.DoorOptions(name)
+    End Function
+
     Private Sub CheckConnected()
         If Not connected Then Throw New InvalidOperationException("The device is not connected")
     End Sub

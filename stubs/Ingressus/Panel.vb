@@ -7,6 +7,20 @@ Friend Class Panel
     Public Shared ReadOnly BaudRate As Integer = 115200
     Public Shared ReadOnly DeviceID As Integer = 1
     Public Shared ReadOnly CommKey As String = ""
+    Public Shared Gateway As String = "127.0.0.1"
+    Public Shared Subnet As String = "255.0.0.0"
+    Public Shared ReadOnly MAC As String = "02:00:00:00:00:01"
+    Public Shared ReadOnly SerialNum As String = "STANDIN0001"
+    Public Shared ReadOnly Firmware As String = "1.0 (stand-in)"
+    Public Shared ReadOnly Model As String = "Stand-in panel"
+
+    Public Shared ReadOnly Doors As Integer = 4
+
+    ''' <summary>The value of each door option, the same on every door.</summary>
+    Public Shared ReadOnly DoorOptions As New Dictionary(Of String, String) From {
+        {"MultiCardOpenDoor", "0"}, {"FirstCardOpenDoor", "0"}, {"KeepOpenTimeZone", "0"}, {"Intertime", "0"},
+        {"VerifyType", "0"}, {"ValidTZ", "1"}, {"ForcePassWord", "0"}, {"SupperPassWord", "0"}, {"CloseAndLock", "0"},
+        {"SensorType", "0"}, {"Drivertime", "5"}, {"Detectortime", "15"}}
 
     ''' <summary>The key fields of each table the panel keeps.</summary>
     Public Shared ReadOnly Keys As New Dictionary(Of String, String()) From {
