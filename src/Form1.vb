@@ -470,6 +470,13 @@ Partial Public Class Form1
         Return String.Join(vbTab, fields)
     End Function
 
+    ' The record tab's key boxes as the panel's field=value data.
+    Private Function KeyData(ByVal page As Control) As String
+        Dim keys As Integer
+        Dim boxes As Control() = RecordBoxes(page, keys)
+        Return RecordData(boxes, keys)
+    End Function
+
     Private Sub ShowRecords(ByVal page As Control, ByVal records As String())
         If records.Length = 0 Then ShowCurrentStatus(page.Text & ": no record found")
         For Each record As String In records
@@ -495,9 +502,7 @@ Partial Public Class Form1
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
-                Dim keys As Integer
-                Dim boxes As Control() = RecordBoxes(page, keys)
-                Dim records As String() = sdk.GetDeviceData(page.Text, RecordData(boxes, keys))
+                Dim records As String() = sdk.GetDeviceData(page.Text, KeyData(page))
                 ShowRecords(page, records)
                 If records.Length > 0 Then
                     For Each field As String In records(0).Split(vbTab(0))
@@ -516,9 +521,7 @@ Partial Public Class Form1
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
-                Dim keys As Integer
-                Dim boxes As Control() = RecordBoxes(page, keys)
-                ShowCurrentStatus(page.Text & ": " & sdk.DeleteDeviceData(page.Text, RecordData(boxes, keys)) & " record(s) deleted")
+                ShowCurrentStatus(page.Text & ": " & sdk.DeleteDeviceData(page.Text, KeyData(page)) & " record(s) deleted")
             End If
         Catch ex As Exception
             ShowCurrentStatus(ex.Message)
