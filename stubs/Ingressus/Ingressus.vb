@@ -40,10 +40,11 @@ Public Class Ingressus
             If pair Is Nothing OrElse pair = name & "=" Then Throw New ArgumentException("The key field " & name & " is empty")
             key.Add(pair)
         Next
+        Dim query As String = String.Join(ControlChars.Tab, key)
         If table = "General Log" Then
             Panel.Events.Add(data)
         Else
-            Panel.Table(table).RemoveAll(Function(r) Panel.Matches(r, String.Join(ControlChars.Tab, key)))
+            Panel.Table(table).RemoveAll(Function(r) Panel.Matches(r, query))
         End If
         Panel.Table(table).Add(data)
     End Sub

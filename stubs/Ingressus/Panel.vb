@@ -43,8 +43,9 @@ Friend Class Panel
 
     ''' <summary>True when the record holds every field=value pair of the query.</summary>
     Public Shared Function Matches(ByVal record As String, ByVal query As String) As Boolean
+        Dim fields As String() = record.Split(ControlChars.Tab)
         For Each pair As String In query.Split(ControlChars.Tab)
-            If Array.IndexOf(record.Split(ControlChars.Tab), pair) < 0 Then Return False
+            If Array.IndexOf(fields, pair) < 0 Then Return False
         Next
         Return True
     End Function
