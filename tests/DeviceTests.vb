@@ -12,9 +12,14 @@ Public Class DeviceTests
     <Fact>
     Public Sub ANewIPShowsInTheNextScanAndTheOldOneIsThenRefused()
         Click("btnScanDevice")
-        Box("txtNewGateway").Text = "127.0.0.1"
+        Box("txtNewGateway").Text = "127.0.0.x"
         Box("txtNewIP").Text = "127.0.0.2"
         Try
+            Click("btnChangeDevice")
+            Said()
+            Click("btnScanDevice")
+            Assert.Contains("IPAddress=127.0.0.1", Said())
+            Box("txtNewGateway").Text = "127.0.0.1"
             Click("btnChangeDevice")
             Said()
             Click("btnScanDevice")

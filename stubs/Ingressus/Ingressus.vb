@@ -85,12 +85,13 @@ Public Class Ingressus
                                          "Gateway=" & Panel.Gateway, "Subnet=" & Panel.Subnet, "Firmware=" & Panel.Firmware, "Model=" & Panel.Model)}
     End Function
 
-    ''' <summary>Gives the device with that MAC a new IP address, gateway and subnet.</summary>
+    ''' <summary>Gives the device with that MAC a new IP address, gateway and subnet; none of them when one isn't an address.</summary>
     Public Shared Sub ModifyIPAddress(ByVal mac As String, ByVal ip As String, ByVal gateway As String, ByVal subnet As String)
         If mac <> Panel.MAC Then Throw New ArgumentException("No device has the MAC " & mac)
-        Panel.IPAddress = Net.IPAddress.Parse(ip).ToString()
-        Panel.Gateway = Net.IPAddress.Parse(gateway).ToString()
-        Panel.Subnet = Net.IPAddress.Parse(subnet).ToString()
+        Dim addresses As Net.IPAddress() = {Net.IPAddress.Parse(ip), Net.IPAddress.Parse(gateway), Net.IPAddress.Parse(subnet)}
+        Panel.IPAddress = addresses(0).ToString()
+        Panel.Gateway = addresses(1).ToString()
+        Panel.Subnet = addresses(2).ToString()
     End Sub
 
     Public Function GetDoorOptions(ByVal door As Integer, ByVal name As String) As String
