@@ -6,24 +6,15 @@ Partial Public Class Form1
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' components stays Nothing when the designer adds no components, so the check avoids a
-        ' NullReferenceException. When disposing is False the call comes from the finalizer, and
-        ' managed objects must not be touched then.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
-        ' This runs whether disposing is True or False, so the base form always releases its own
-        ' handle and child controls, even when components was Nothing.
         MyBase.Dispose(disposing)
     End Sub
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Fields declared without WithEvents cannot appear in a Handles clause. Any event from them
-    ''' has to be attached with AddHandler instead.
-    ''' </summary>
     Private groupBox1 As System.Windows.Forms.GroupBox
     Private txtDeviceID As System.Windows.Forms.TextBox
     Private txtBaudrate As System.Windows.Forms.TextBox
@@ -33,18 +24,10 @@ Partial Public Class Form1
     Private lblDeviceID As System.Windows.Forms.Label
     Private lblBaudrate As System.Windows.Forms.Label
     Private lblComPort As System.Windows.Forms.Label
-    ''' <summary>
-    ''' WithEvents lets handler methods bind to this control's events through Handles. Removing the
-    ''' keyword breaks every Handles clause that names the field.
-    ''' </summary>
     Friend WithEvents rbCOM As System.Windows.Forms.RadioButton
     Friend WithEvents rbTCP As System.Windows.Forms.RadioButton
     Private lblPort As System.Windows.Forms.Label
     Private lblIP As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Like the other WithEvents buttons, this one's Click handler is bound by Handles. Renaming
-    ''' the field requires renaming it in those clauses too.
-    ''' </summary>
     Friend WithEvents btnDisconnect As System.Windows.Forms.Button
     Friend WithEvents btnConnect As System.Windows.Forms.Button
     Private txtTimeout As System.Windows.Forms.TextBox
@@ -271,10 +254,6 @@ Partial Public Class Form1
     Private label63 As System.Windows.Forms.Label
     Private label64 As System.Windows.Forms.Label
     Private label65 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' This is one of the few text boxes declared WithEvents, so its events can be handled through
-    ''' Handles. The other text boxes cannot be wired that way.
-    ''' </summary>
     Friend WithEvents txtTemplate As System.Windows.Forms.TextBox
     Private label69 As System.Windows.Forms.Label
     Friend WithEvents btnDelAllTemp As System.Windows.Forms.Button
@@ -298,10 +277,6 @@ Partial Public Class Form1
     Private label67 As System.Windows.Forms.Label
     Private label66 As System.Windows.Forms.Label
     Private label59 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Declared WithEvents, so selection changes in this list can drive handlers through Handles.
-    ''' cboDoorP and cboSysP are plain fields and cannot.
-    ''' </summary>
     Friend WithEvents cboMAC As System.Windows.Forms.ComboBox
     Private tabPage12 As System.Windows.Forms.TabPage
     Private label77 As System.Windows.Forms.Label
@@ -343,32 +318,12 @@ Partial Public Class Form1
     Private txtOptHour As System.Windows.Forms.TextBox
     Private txtOptMin As System.Windows.Forms.TextBox
     Friend WithEvents btnClear As System.Windows.Forms.Button
-    ''' <summary>
-    ''' This button is declared WithEvents like the named buttons, so its handler is bound by
-    ''' Handles on Button1.
-    ''' </summary>
     Friend WithEvents Button1 As System.Windows.Forms.Button
 
-    ''' <summary>
-    ''' Dim at class level makes this field Private. A Boolean field starts as False, so the form
-    ''' counts as not connected until code sets it.
-    ''' </summary>
     Dim bIsConnected As Boolean
 
-    ''' <summary>
-    ''' This reference is Nothing until it is assigned, so any member called on it before then
-    ''' throws a NullReferenceException.
-    ''' </summary>
     Dim sdk As Ingressus.Ingressus
-    ''' <summary>
-    ''' A System.Windows.Forms.Timer raises Tick on the UI thread through the message loop. Its
-    ''' handler can therefore update controls directly, but a long handler blocks the form.
-    ''' </summary>
     Dim monitorTimer As System.Windows.Forms.Timer
-    ''' <summary>
-    ''' The list is Nothing until it is created, so reading or adding to it before then throws a
-    ''' NullReferenceException.
-    ''' </summary>
     Dim listDevice As List(Of ObjDevice)
 
     Private Sub ShowCurrentStatus(ByVal text As String)
