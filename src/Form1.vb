@@ -336,7 +336,7 @@ Partial Public Class Form1
     End Function
 
     ' The IP/Port and Com Port/Baudrate boxes lie on the same spot: only the chosen link's show.
-    Private Sub rbTCP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbTCP.Click, rbCOM.Click, MyBase.Load
+    Private Sub ShowLinkFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbTCP.Click, rbCOM.Click, MyBase.Load
         For Each box As Control In New Control() {lblIP, txtIP, lblPort, txtPort}
             box.Visible = rbTCP.Checked
         Next
@@ -439,7 +439,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub btnSetUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetUser.Click, btnSetTemp.Click, btnSetUserAL.Click, btnSetHoliday.Click, btnSetTimezone.Click, btnSetGeneral.Click, btnSetFirst.Click, btnSetMulti.Click, btnSetLinkage.Click
+    Private Sub SetRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetUser.Click, btnSetTemp.Click, btnSetUserAL.Click, btnSetHoliday.Click, btnSetTimezone.Click, btnSetGeneral.Click, btnSetFirst.Click, btnSetMulti.Click, btnSetLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
@@ -453,7 +453,7 @@ Partial Public Class Form1
     End Sub
 
     ' Fills the tab's boxes from the first record found with the tab's key.
-    Private Sub btnGetUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetUser.Click, btnGetTemp.Click, btnGetAL.Click, btnGetHoliday.Click, btnGetTimezone.Click, btnGetGeneral.Click, btnGetFirst.Click, btnGetMulti.Click, btnGetLinkage.Click
+    Private Sub GetRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetUser.Click, btnGetTemp.Click, btnGetAL.Click, btnGetHoliday.Click, btnGetTimezone.Click, btnGetGeneral.Click, btnGetFirst.Click, btnGetMulti.Click, btnGetLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
@@ -472,7 +472,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub btnDelUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelUser.Click, btnDelTemp.Click, btnDeleteUserAL.Click, btnDeleteHoliday.Click, btnDeleteTimezone.Click, btnDeleteGeneral.Click, btnDelFirst.Click, btnDeleteMulti.Click, btnDelLinkage.Click
+    Private Sub DeleteRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelUser.Click, btnDelTemp.Click, btnDeleteUserAL.Click, btnDeleteHoliday.Click, btnDeleteTimezone.Click, btnDeleteGeneral.Click, btnDelFirst.Click, btnDeleteMulti.Click, btnDelLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
@@ -483,7 +483,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub btnGetAllUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetAllUser.Click, btnGetAllTemp.Click, btnGetAllAL.Click, btnGetAllHoliday.Click, btnGetAllTimezone.Click, btnGetAllGeneral.Click, btnGetAllFirst.Click, btnGetAllMulti.Click, btnGetAllLinkage.Click
+    Private Sub GetAllRecords_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetAllUser.Click, btnGetAllTemp.Click, btnGetAllAL.Click, btnGetAllHoliday.Click, btnGetAllTimezone.Click, btnGetAllGeneral.Click, btnGetAllFirst.Click, btnGetAllMulti.Click, btnGetAllLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
@@ -494,7 +494,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub btnDelAllUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelAllUser.Click, btnDelAllTemp.Click, btnDeleteAllAL.Click, btnDelAllHoliday.Click, btnDeleteAllTimezone.Click, btnDeleteAllGeneral.Click, btnDelAllFirst.Click, btnDelAllMulti.Click, btnDelAllLinkage.Click
+    Private Sub DeleteAllRecords_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelAllUser.Click, btnDelAllTemp.Click, btnDeleteAllAL.Click, btnDelAllHoliday.Click, btnDeleteAllTimezone.Click, btnDeleteAllGeneral.Click, btnDelAllFirst.Click, btnDelAllMulti.Click, btnDelAllLinkage.Click
         Try
             If IsDeviceConnected() Then
                 Dim page As Control = CType(sender, Control).Parent
