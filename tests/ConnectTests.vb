@@ -33,7 +33,7 @@ Public Class ConnectTests
     End Sub
 
     <Fact>
-    Public Sub AWrongCommKeyOrAddressIsRefusedAndAJobThenOnlySaysSo()
+    Public Sub AWrongCommKeyOrAddressIsRefusedAndAButtonThenOnlySaysSo()
         Box("txtCommKey").Text = "1234"
         Connect()
         Box("txtCommKey").Text = ""
